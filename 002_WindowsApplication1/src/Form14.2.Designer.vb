@@ -1,0 +1,54 @@
+Partial Class Form14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel40 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel27 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel26 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel25 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel24 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel22 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel20 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel19 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel45 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel21 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox36 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox35 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox34 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox33 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+End Class
