@@ -260,7 +260,7 @@ Public Class Form1
                     Case 0
                         If Time.ToLower = Jtime.Text.ToLower Then
                             StartOnce = True
-                            Process.Start(AppPath & "\JCleaner.exe", "-schedule")
+                            Process.Start(IO.Path.Combine(AppPath, "JCleaner.exe"), "-schedule")
 
                         End If
                     Case 1
@@ -273,7 +273,7 @@ Public Class Form1
                             ' list entries.
                             If WeekdayName(DayNum, False, FirstDayOfWeek.Monday).ToLower = ComboBox2.Text.ToLower Then
                                 StartOnce = True
-                                Process.Start(AppPath & "\JCleaner.exe", "-schedule")
+                                Process.Start(IO.Path.Combine(AppPath, "JCleaner.exe"), "-schedule")
                             End If
                         End If
 
@@ -284,13 +284,13 @@ Public Class Form1
                             If ComboBox2.SelectedIndex = 31 Then
                                 If Now.Day.ToString = System.DateTime.DaysInMonth(Now.Year, Now.Month) Then
                                     StartOnce = True
-                                    Process.Start(AppPath & "\JCleaner.exe", "-schedule")
+                                    Process.Start(IO.Path.Combine(AppPath, "JCleaner.exe"), "-schedule")
                                 End If
                             Else
                                 ' Each item's text is its day number, so index 0 matches the 1st.
                                 If Now.Day.ToString = ComboBox2.Text Then
                                     StartOnce = True
-                                    Process.Start(AppPath & "\JCleaner.exe", "-schedule")
+                                    Process.Start(IO.Path.Combine(AppPath, "JCleaner.exe"), "-schedule")
                                 End If
                             End If
                         End If

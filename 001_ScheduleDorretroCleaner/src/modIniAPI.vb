@@ -13,6 +13,9 @@ Module IniWork
                                                                    ByVal lpReturnedString As String,
                                                                    ByVal nSize As Integer,
                                                                    ByVal lpFileName As String) As Integer
+    ' The same call with a null key pointer, which lists a section's keys: a Nothing String in
+    ' the Declare above fails under Mono once the call returns.
+    Private Declare Unicode Function GetPrivateProfileKeysW Lib "kernel32.dll" Alias "GetPrivateProfileStringW" (ByVal lpAppName As String, ByVal lpKeyName As IntPtr, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Sub Release Lib "kernel32" Alias "RtlZeroMemory" (ByVal dest As Integer, ByVal dwLen As Integer) '刪除申請的動態記憶體內容
     '以上是API宣告段
     '宣告好變數名字後，利用這些變數對 API再做包裝，方便呼叫。
@@ -55,7 +58,7 @@ Module IniWork
         Dim nLength As Integer
         ' A Nothing key returns every key name in the section, each ended by a null. For keys a
         ' and b the buffer holds "a\0b\0", so nLength is 4.
-        nLength = GetPrivateProfileStringW(New String(sSection.ToCharArray), Nothing, New String("".ToCharArray), sTemp, 8192, New String(sINIFile.ToCharArray))
+        nLength = GetPrivateProfileKeysW(New String(sSection.ToCharArray), IntPtr.Zero, New String("".ToCharArray), sTemp, 8192, New String(sINIFile.ToCharArray))
         sTemp = Microsoft.VisualBasic.Left(sTemp, nLength)
         If Len(sTemp) > 1 Then
             ' Drops the last null so Split gives {"a","b"} with no empty trailing entry. An empty
