@@ -213,7 +213,7 @@ Partial Public Class Form14
         End If
     End Sub
 
-    Private Sub GroupBox7_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles GroupBox7.Paint
+    Private Sub GroupBox7_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles GroupBox7.Paint, GroupBox5.Paint
 
         If OStype > 5 Then
             Dim g As System.Drawing.Graphics
@@ -223,7 +223,7 @@ Partial Public Class Form14
 
             ' Only list views with no border of their own get a 2-pixel frame, drawn on the group
             ' box around their bounds.
-            For Each item As Control In GroupBox7.Controls
+            For Each item As Control In sender.Controls
                 If TypeOf item Is ListView Then
 
                     If CType(item, ListView).BorderStyle = BorderStyle.None Then g.DrawRectangle(p, _
@@ -346,11 +346,11 @@ Partial Public Class Form14
                 Next
                 writeINI(AppPath() & ConfPatch, "DBapp", e.Node.Tag, Convert.ToInt32(e.Node.Checked), False)
 
-            Else
+            ElseIf InStr(e.Node.Tag, "|") Then
                 ' Tag is "key|index". The index picks the ScanDiskList entry and the key names the
                 ' INI value. Both replacements are needed because the current state is not known,
                 ' and every "|0|" and "|1|" in the entry is rewritten. For example, unchecking
-                ' turns "x|1|y" into "x|0|y". A Tag without "|" throws here.
+                ' turns "x|1|y" into "x|0|y". A top node's Tag ("0", "1", "3", "4") saves nothing.
                 Dim ArrData As String() = Split(e.Node.Tag, "|")
                 ScanDiskList(Val(ArrData(1))) = Replace(ScanDiskList(Val(ArrData(1))), "|0|", "|" & Convert.ToInt32(e.Node.Checked).ToString & "|")
                 ScanDiskList(Val(ArrData(1))) = Replace(ScanDiskList(Val(ArrData(1))), "|1|", "|" & Convert.ToInt32(e.Node.Checked).ToString & "|")
