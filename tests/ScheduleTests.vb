@@ -34,7 +34,7 @@ Public Class ScheduleTests
         Return Schedule.IniWork.sGetINI(Config, "Schedule", Key, "(none)")
     End Function
 
-    Private Shared Function WaitFor(ByVal Condition As Func(Of Boolean), ByVal Seconds As Integer) As Boolean
+    Friend Shared Function WaitFor(ByVal Condition As Func(Of Boolean), ByVal Seconds As Integer) As Boolean
         Dim Until As Date = Now.AddSeconds(Seconds)
         While Not Condition() And Now < Until
             Application.DoEvents()
