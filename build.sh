@@ -11,8 +11,8 @@ done
 chmod +x bin/schtasks.exe
 [ "$1" = test ] || exit 0
 dotnet build -nologo -v quiet tests/Tests.vbproj
+chmod +x bin/schtasks.exe bin/tests/schtasks.exe
 cd bin/tests
-chmod +x schtasks.exe
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe Tests.dll -noappdomain -parallel none | tee ../test.log
 # The closing line that CI counts.
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' ../test.log | {

@@ -302,7 +302,7 @@ Public Class MainTests
     <Fact>
     Public Sub M8_SetScheduleStartsScheduleFromTheInstallFolder()
         Start("")
-        Dim Windows As Func(Of String()) = Function() Xdotool("search --name ""JCleaner: Schedule""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Windows As Func(Of String()) = Function() ScheduleTests.Xdotool("search --name ""JCleaner: Schedule""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Dim Before As String() = Windows()
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -370,10 +370,4 @@ Public Class MainTests
             End Sub)
     End Sub
 
-    Private Shared Function Xdotool(ByVal Args As String) As String
-        Dim Tool As Process = Process.Start(New ProcessStartInfo("xdotool", Args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim Output As String = Tool.StandardOutput.ReadToEnd()
-        Tool.WaitForExit()
-        Return Output.Trim
-    End Function
 End Class

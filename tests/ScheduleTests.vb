@@ -71,7 +71,7 @@ Public Class ScheduleTests
         Return Started
     End Function
 
-    Private Shared Function Xdotool(ByVal Args As String) As String
+    Friend Shared Function Xdotool(ByVal Args As String) As String
         Dim Tool As Process = Process.Start(New ProcessStartInfo("xdotool", Args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim Output As String = Tool.StandardOutput.ReadToEnd()
         Tool.WaitForExit()
