@@ -205,7 +205,7 @@ Public Class MainTests
                 Assert.Equal("*.xyz", Form14.ListView10.Items(8).Text)
                 WhileOpen(Sub() Click(Form14.LinkLabel45), Function() Main.My.MyProject.Forms.Form7,
                           Sub(Form7)
-                              Form7.TextBox1.Text = "/tmp/kept"
+                              Form7.TextBox1.Text = "C:\Temp\Kept"
                               Form7.Button1.PerformClick()
                               Form7.TextBox1.Text = "/tmp/dropped"
                               Form7.Button1.PerformClick()
@@ -223,7 +223,7 @@ Public Class MainTests
                 Assert.Equal("*.xyz", Form14.ListView10.Items(8).Text)
                 Assert.False(Form14.TreeView1.Nodes("0").Nodes(0).Checked)
                 WhileOpen(Sub() Click(Form14.LinkLabel45), Function() Main.My.MyProject.Forms.Form7,
-                          Sub(Form7) Assert.Equal({"/tmp/kept"}, Form7.ListBox1.Items.Cast(Of String)))
+                          Sub(Form7) Assert.Equal({"C:\Temp\Kept"}, Form7.ListBox1.Items.Cast(Of String)))
             End Sub)
     End Sub
 

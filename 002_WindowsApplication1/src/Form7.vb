@@ -21,20 +21,20 @@ Public Class Form7
         Me.Controls.AddRange(New Control() {ListBox1, TextBox1, Button1, Button2})
         Me.Text = LanguageBD(103) : Button1.Text = LanguageBD(127) : Button2.Text = LanguageBD(121)
         For Each Entry As String In sGetINIAllKeyInSection(AppPath() & ConfPatch, Section)
-            If Entry <> "" Then ListBox1.Items.Add(Replace(Entry, ":", "="))
+            If Entry <> "" Then ListBox1.Items.Add(Entry)
         Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Trim(TextBox1.Text) = "" Or ListBox1.Items.Contains(Trim(TextBox1.Text)) Then Exit Sub
-        writeINI(AppPath() & ConfPatch, Section, Replace(Trim(TextBox1.Text), "=", ":"), "1", False)
+        writeINI(AppPath() & ConfPatch, Section, Trim(TextBox1.Text), "1", False)
         ListBox1.Items.Add(Trim(TextBox1.Text))
         TextBox1.Text = ""
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ListBox1.SelectedIndex < 0 Then Exit Sub
-        writeINI(AppPath() & ConfPatch, Section, Replace(ListBox1.SelectedItem, "=", ":"), "", True)
+        writeINI(AppPath() & ConfPatch, Section, ListBox1.SelectedItem, "", True)
         ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
     End Sub
 End Class

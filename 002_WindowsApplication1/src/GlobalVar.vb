@@ -23,7 +23,8 @@ Module GlobalVar
     Public IgnLogFPATH As Integer = 0
     Public IgnWFullPath As Integer = 0
     Public BackupTyped As Double
-    Public OStype As Integer = 6
+    ''' <summary>The major version of the system; above 5 the lists get their own frames.</summary>
+    Public OStype As Integer = Val(WTask.GetOSv)
     Public LV_Border_Color As Color = Color.FromArgb(200, 200, 200)
     ''' <summary>Which ignored list Form7 shows: 0 the registry cleaner's, 1 the disk cleaner's.</summary>
     Public CurentIgnoreType As Integer = 0
