@@ -148,6 +148,9 @@ Public Class MainTests
                 Assert.True(Form14.ListView1.Items.Cast(Of ListViewItem).All(Function(Item) Item.Checked))
                 Click(Form14.LinkLabel2)
                 Assert.True(Form14.ListView1.Items.Cast(Of ListViewItem).All(Function(Item) Not Item.Checked))
+                Dim Shot As New Bitmap(Form14.GroupBox5.Width, Form14.GroupBox5.Height)
+                Form14.GroupBox5.DrawToBitmap(Shot, New Rectangle(Point.Empty, Shot.Size))
+                Assert.Equal(Main.GlobalVar.LV_Border_Color.ToArgb, Shot.GetPixel(Form14.ListView1.Left - 1, Form14.ListView1.Top + 5).ToArgb)
                 WhileOpen(Sub() Click(Form14.LinkLabel21), Function() Main.My.MyProject.Forms.Form7,
                           Sub(Form7)
                               Form7.TextBox1.Text = "HKCU\Software\Kept"
