@@ -125,11 +125,14 @@ Public Class MainTests
                 Assert.Equal("Test3", Saved("Language", "Name"))
                 Assert.Equal("Reglages", Form14.Text)
                 Assert.Equal("Reglages", Window.SettingsToolStripMenuItem.Text)
-                Assert.False(Form14.CheckBox29.Checked)
+                Assert.False(Form14.CheckBox29.Checked Or Form14.CheckBox16.Enabled)
                 Form14.CheckBox29.Checked = True
+                Assert.True(Form14.CheckBox16.Enabled)
                 Form14.CheckBox16.Checked = True
+                Form14.CheckBox29.Checked = False
+                Assert.False(Form14.CheckBox16.Enabled)
             End Sub)
-        Assert.Equal("1", Saved("General", "AutoUpdate"))
+        Assert.Equal("0", Saved("General", "AutoUpdate"))
         Assert.Equal("1", Saved("General", "NoNewContent"))
     End Sub
 
@@ -306,7 +309,10 @@ Public Class MainTests
     Public Sub M8_SetScheduleStartsScheduleFromTheInstallFolder()
         Start("")
         Dim Windows As Func(Of String()) = Function() ScheduleTests.Xdotool("search --name ""JCleaner: Schedule""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        ' The ids of the processes that run Schedule.exe, read from their command lines.
+        Dim Schedules As Func(Of Integer()) = Function() Process.GetProcesses().Where(Function(P) File.Exists("/proc/" & P.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & P.Id & "/cmdline").Contains("Schedule.exe")).Select(Function(P) P.Id).ToArray()
         Dim Before As String() = Windows()
+        Dim Running As Integer() = Schedules()
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
                 Click(Form14.LinkLabel5)
@@ -315,7 +321,9 @@ Public Class MainTests
         Try
             Assert.True(ScheduleTests.WaitFor(Function() Windows().Except(Before).Any, 20))
         Finally
-            Process.Start(New ProcessStartInfo("pkill", "-f Schedule.exe") With {.UseShellExecute = False}).WaitForExit()
+            For Each Id As Integer In Schedules().Except(Running)
+                Process.GetProcessById(Id).Kill()
+            Next
         End Try
     End Sub
 

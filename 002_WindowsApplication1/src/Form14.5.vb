@@ -189,6 +189,8 @@ Partial Public Class Form14
     End Sub
 
     Private Sub CheckBox29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox29.CheckedChanged
+        ' "Do not check for new content" is a sub-option of the auto check: it can be used only while that is on.
+        CheckBox16.Enabled = CheckBox29.Checked
         SaveCheck(CheckBox29, 20, "General", "AutoUpdate")
     End Sub
 
