@@ -164,6 +164,14 @@ Public Class ScheduleTests
         Assert.False(Window.Timer1.Enabled)
         Assert.Equal("Enable", Window.Button1.Text)
         Assert.True(WaitFor(Function() Not File.Exists(TaskFile), 20))
+        ' AddTask tells a registered task from one that the store cannot take.
+        Dim Store As String = Path.GetDirectoryName(TaskFile)
+        Assert.True(Schedule.WTask.AddTask("-M"))
+        Directory.Delete(Store, True)
+        File.WriteAllText(Store, "")
+        Assert.False(Schedule.WTask.AddTask("-M"))
+        File.Delete(Store)
+        Directory.CreateDirectory(Store)
     End Sub
 
     ''' <summary>Ticks of Timer1 in the first seconds of the minute that Jtime holds.</summary>
@@ -225,6 +233,29 @@ Public Class ScheduleTests
         Window.ToolStripMenuItem1.PerformClick()
         Assert.True(Window.Visible)
         Window.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>Minimized through a window manager, the window hides only when the tray icon can bring it back.</summary>
+    <Fact>
+    Public Sub S8_MinimizingHidesOnlyWithTheTrayIcon()
+        Dim Manager As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
+        Try
+            Threading.Thread.Sleep(1500)
+            Open("[Schedule]" & vbLf & "TrayIcon=0" & vbLf)
+            Threading.Thread.Sleep(1000)
+            Dim Id As String = Xdotool("search --onlyvisible --name ""JCleaner: Schedule""").Split(vbLf).Last
+            Xdotool("windowminimize " & Id)
+            Assert.True(WaitFor(Function() Window.WindowState = FormWindowState.Minimized, 10))
+            Assert.True(Window.Visible)
+            Xdotool("windowactivate " & Id)
+            Assert.True(WaitFor(Function() Window.WindowState = FormWindowState.Normal, 10))
+            Window.CheckBox1.Checked = True
+            Xdotool("windowminimize " & Id)
+            Assert.True(WaitFor(Function() Not Window.Visible, 10))
+            Assert.True(Window.NotifyIcon1.Visible)
+        Finally
+            Manager.Kill()
+        End Try
     End Sub
 
     ''' <summary>The tray menu's Stop and Close, chosen in a tray area with the mouse and keys.</summary>

@@ -337,13 +337,14 @@ Public Class Form1
     Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         If Me.WindowState = FormWindowState.Minimized Then
+            ' Only the tray icon can bring a hidden window back, so without it the window stays
+            ' minimized.
             If CheckBox1.CheckState = CheckState.Checked Then
                 NotifyIcon1.Visible = True
+                Me.Hide()
             Else
                 NotifyIcon1.Visible = False
             End If
-
-            Me.Hide()
         End If
     End Sub
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick

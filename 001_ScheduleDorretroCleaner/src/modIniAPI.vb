@@ -150,6 +150,9 @@ Module WTask
                                  Nothing, ' No password/token
                                  3, ' TASK_LOGON_INTERACTIVE_TOKEN
                                  "")
+        ' RegisterTaskDefinition returns the registered task; when the task is not registered,
+        ' regResult stays Nothing and the result is False.
+        AddTask = regResult IsNot Nothing
 
     End Function
 

@@ -79,9 +79,10 @@ Partial Public Class Form14
         Next
         Dim strLang As String
         For Each Ctrl As Control In EnumerateAllControlsOnAForm(Me)
-            ' Only controls with a non-empty Tag are translated; a blank translation keeps the
-            ' designer text.
+            ' Only controls with a non-empty Tag are translated; a blank translation, or a Tag that
+            ' names no entry, keeps the designer text.
             If Ctrl.Tag <> "" Then
+                strLang = ""
                 strLang = LanguageBD(CInt(Ctrl.Tag))
                 If Trim(strLang) = "" Then Continue For
                 Ctrl.Text = strLang
