@@ -19,7 +19,7 @@ Public Class Form1
     Private LoadEnd As Boolean = False
     Private WDay As Integer = 0
     Private MDay As Integer = 0
-    Private StarF As Boolean = False
+    Private StartHidden As Boolean = False
 
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -107,9 +107,9 @@ Public Class Form1
                 ComboBox2.Enabled = False
                 Jtime.Enabled = False
                 Button1.Text = LngBD(4)
-                ' Hiding during Load does not last, so StarF makes Form1_Shown hide the form
+                ' Hiding during Load does not last, so StartHidden makes Form1_Shown hide the form
                 ' again.
-                StarF = True
+                StartHidden = True
                 If CheckBox1.CheckState = CheckState.Checked Then
                     NotifyIcon1.Visible = True
                 Else
@@ -132,10 +132,10 @@ Public Class Form1
     ''' Mode 0 shows one disabled entry, 1 shows seven weekdays, and 2 shows days 1 to 31 plus the
     ''' last-day item. The mode is returned unchanged.
     ''' </summary>
-    Public Function SetFrequency(ByVal Param1 As Integer) As Integer
+    Public Function SetFrequency(ByVal Mode As Integer) As Integer
         Dim I As Integer
 
-        Select Case Param1
+        Select Case Mode
             Case 0
                 ComboBox2.Items.Clear()
                 ComboBox2.Items.Add(LngBD(14))
@@ -164,7 +164,7 @@ Public Class Form1
 
                 End If
         End Select
-        Return Param1
+        Return Mode
     End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -418,7 +418,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        If StarF = True Then Me.Hide()
+        If StartHidden = True Then Me.Hide()
 
     End Sub
 End Class

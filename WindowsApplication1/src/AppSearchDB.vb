@@ -15,7 +15,7 @@ Namespace AppSearchDB
             Dim ArrData As String() = Split(Record & "||||", "|")
             App_id = ArrData(0) : iDataID = ArrData(1) : iDataName = ArrData(2)
             iShowChildData = ArrData(3) : DefaultSel = ArrData(4)
-            SelForFind = sGetINI(AppPath() & ConfPatch, "DBapp", App_id & If(iShowChildData.ToLower = "true", iDataID, ""), DefaultSel)
+            SelForFind = sGetINI(AppPath() & ConfPath, "DBapp", App_id & If(iShowChildData.ToLower = "true", iDataID, ""), DefaultSel)
         End Sub
     End Class
 End Namespace

@@ -12,7 +12,7 @@ Public Class Form1
         SetLanguage()
         LinkLabel5.Text = Environment.UserName
         If SettingAPP(46) = "1" Then
-            Me.Size = New Size(Val(sGetINI(AppPath() & ConfPatch, "UI", "WinW", Me.Width)), Val(sGetINI(AppPath() & ConfPatch, "UI", "WinH", Me.Height)))
+            Me.Size = New Size(Val(sGetINI(AppPath() & ConfPath, "UI", "WinW", Me.Width)), Val(sGetINI(AppPath() & ConfPath, "UI", "WinH", Me.Height)))
         End If
         If SettingAPP(47) = "1" Then PictureBox1.Visible = True : MenuStrip1.Visible = False
         SetHeaders(SettingAPP(50))
@@ -36,8 +36,8 @@ Public Class Form1
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If SettingAPP(46) = "1" Then
-            writeINI(AppPath() & ConfPatch, "UI", "WinW", Me.Width.ToString, False)
-            writeINI(AppPath() & ConfPatch, "UI", "WinH", Me.Height.ToString, False)
+            writeINI(AppPath() & ConfPath, "UI", "WinW", Me.Width.ToString, False)
+            writeINI(AppPath() & ConfPath, "UI", "WinH", Me.Height.ToString, False)
         End If
     End Sub
 

@@ -2,42 +2,42 @@ Partial Public Class Form14
     Inherits System.Windows.Forms.Form
 
     Private Sub CheckBox30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox30.CheckedChanged
-        ' While LoadCopleteV is 0 the change is ignored, so neither SettingAPP nor the INI file
+        ' While LoadCompleteV is 0 the change is ignored, so neither SettingAPP nor the INI file
         ' follows check states set at that time. The other option handlers use the same guard.
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         If CheckBox30.CheckState = CheckState.Checked Then
             SettingAPP(25) = "1"
-            writeINI(AppPath() & ConfPatch, "Manual", "CreateBackup1", "1", False)
+            writeINI(AppPath() & ConfPath, "Manual", "CreateBackup1", "1", False)
         Else
             SettingAPP(25) = "0"
-            writeINI(AppPath() & ConfPatch, "Manual", "CreateBackup1", "0", False)
+            writeINI(AppPath() & ConfPath, "Manual", "CreateBackup1", "0", False)
         End If
     End Sub
 
     Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox28.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         If CheckBox28.CheckState = CheckState.Checked Then
             SettingAPP(26) = "1"
-            writeINI(AppPath() & ConfPatch, "Uninstall", "CreateBackup", "1", False)
+            writeINI(AppPath() & ConfPath, "Uninstall", "CreateBackup", "1", False)
         Else
             SettingAPP(26) = "0"
-            writeINI(AppPath() & ConfPatch, "Uninstall", "CreateBackup", "0", False)
+            writeINI(AppPath() & ConfPath, "Uninstall", "CreateBackup", "0", False)
         End If
     End Sub
 
     Private Sub CheckBox27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox27.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         If CheckBox27.CheckState = CheckState.Checked Then
             SettingAPP(27) = "1"
-            writeINI(AppPath() & ConfPatch, "StartUP", "CreateBackup", "1", False)
+            writeINI(AppPath() & ConfPath, "StartUP", "CreateBackup", "1", False)
         Else
             SettingAPP(27) = "0"
-            writeINI(AppPath() & ConfPatch, "StartUP", "CreateBackup", "0", False)
+            writeINI(AppPath() & ConfPath, "StartUP", "CreateBackup", "0", False)
         End If
     End Sub
 
     Private Sub CheckBox33_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox33.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
 
         ' The same check boxes serve both the one-click page and the scheduled page. When
         ' LinkLabel6 is visible, the Schedule section is edited. Schedule slots in SettingAPP are
@@ -45,91 +45,91 @@ Partial Public Class Form14
         If LinkLabel6.Visible = False Then
             If CheckBox33.CheckState = CheckState.Checked Then
                 SettingAPP(28) = "1"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JRC", "1", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JRC", "1", False)
             Else
                 SettingAPP(28) = "0"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JRC", "0", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JRC", "0", False)
             End If
         Else
             If CheckBox33.CheckState = CheckState.Checked Then
                 SettingAPP(56) = "1"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JRC", "1", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JRC", "1", False)
             Else
                 SettingAPP(56) = "0"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JRC", "0", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JRC", "0", False)
             End If
         End If
     End Sub
 
     Private Sub CheckBox34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox34.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
 
         If LinkLabel6.Visible = False Then
             If CheckBox34.CheckState = CheckState.Checked Then
                 SettingAPP(29) = "1"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JDC", "1", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JDC", "1", False)
             Else
                 SettingAPP(29) = "0"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JDC", "0", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JDC", "0", False)
             End If
         Else
             If CheckBox34.CheckState = CheckState.Checked Then
                 SettingAPP(57) = "1"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JDC", "1", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JDC", "1", False)
             Else
                 SettingAPP(57) = "0"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JDC", "0", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JDC", "0", False)
             End If
         End If
     End Sub
 
     Private Sub CheckBox35_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox35.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
 
         If LinkLabel6.Visible = False Then
             If CheckBox35.CheckState = CheckState.Checked Then
                 SettingAPP(30) = "1"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JHC", "1", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JHC", "1", False)
             Else
                 SettingAPP(30) = "0"
-                writeINI(AppPath() & ConfPatch, "OneClick", "JHC", "0", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "JHC", "0", False)
             End If
         Else
             If CheckBox35.CheckState = CheckState.Checked Then
                 SettingAPP(58) = "1"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JHC", "1", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JHC", "1", False)
             Else
                 SettingAPP(58) = "0"
-                writeINI(AppPath() & ConfPatch, "Schedule", "JHC", "0", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "JHC", "0", False)
             End If
         End If
     End Sub
 
     Private Sub CheckBox32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox32.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
 
         If LinkLabel6.Visible = False Then
             If CheckBox32.CheckState = CheckState.Checked Then
                 SettingAPP(31) = "1"
-                writeINI(AppPath() & ConfPatch, "OneClick", "AutoDel", "1", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "AutoDel", "1", False)
                 ' The delay box and its label can be used only while auto delete is on.
                 NumericUpDown1.Enabled = True
                 Label59.Enabled = True
             Else
                 SettingAPP(31) = "0"
-                writeINI(AppPath() & ConfPatch, "OneClick", "AutoDel", "0", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "AutoDel", "0", False)
                 NumericUpDown1.Enabled = False
                 Label59.Enabled = False
             End If
         Else
             If CheckBox32.CheckState = CheckState.Checked Then
                 SettingAPP(59) = "1"
-                writeINI(AppPath() & ConfPatch, "Schedule", "AutoDel", "1", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "AutoDel", "1", False)
                 NumericUpDown1.Enabled = True
                 Label59.Enabled = True
             Else
                 SettingAPP(59) = "0"
-                writeINI(AppPath() & ConfPatch, "Schedule", "AutoDel", "0", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "AutoDel", "0", False)
                 NumericUpDown1.Enabled = False
                 Label59.Enabled = False
             End If
@@ -137,48 +137,48 @@ Partial Public Class Form14
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        ' A number is stored only when LoadCopleteV is exactly 1 and CydetraProgLoadComplete is
+        ' A number is stored only when LoadCompleteV is exactly 1 and CydetraProgLoadComplete is
         ' 7; at any other time the new value is not saved.
-        If LoadCopleteV = 1 Then
+        If LoadCompleteV = 1 Then
 
             If LinkLabel6.Visible = False Then
                 If CydetraProgLoadComplete = 7 Then
                     SettingAPP(33) = NumericUpDown1.Value.ToString
-                    writeINI(AppPath() & ConfPatch, "OneClick", "SecToADel", NumericUpDown1.Value.ToString, False)
+                    writeINI(AppPath() & ConfPath, "OneClick", "SecToADel", NumericUpDown1.Value.ToString, False)
                 End If
             Else
                 If CydetraProgLoadComplete = 7 Then
                     SettingAPP(61) = NumericUpDown1.Value.ToString
-                    writeINI(AppPath() & ConfPatch, "Schedule", "SecToADel", NumericUpDown1.Value.ToString, False)
+                    writeINI(AppPath() & ConfPath, "Schedule", "SecToADel", NumericUpDown1.Value.ToString, False)
                 End If
             End If
         End If
     End Sub
 
     Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         If LinkLabel6.Visible = False Then
             If CheckBox36.CheckState = CheckState.Checked Then
                 SettingAPP(32) = "1"
-                writeINI(AppPath() & ConfPatch, "OneClick", "AutoReScan", "1", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "AutoReScan", "1", False)
                 ' The rescan count and its label can be used only while auto rescan is on.
                 NumericUpDown2.Enabled = True
                 Label62.Enabled = True
             Else
                 SettingAPP(32) = "0"
-                writeINI(AppPath() & ConfPatch, "OneClick", "AutoReScan", "0", False)
+                writeINI(AppPath() & ConfPath, "OneClick", "AutoReScan", "0", False)
                 NumericUpDown2.Enabled = False
                 Label62.Enabled = False
             End If
         Else
             If CheckBox36.CheckState = CheckState.Checked Then
                 SettingAPP(60) = "1"
-                writeINI(AppPath() & ConfPatch, "Schedule", "AutoReScan", "1", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "AutoReScan", "1", False)
                 NumericUpDown2.Enabled = True
                 Label62.Enabled = True
             Else
                 SettingAPP(60) = "0"
-                writeINI(AppPath() & ConfPatch, "Schedule", "AutoReScan", "0", False)
+                writeINI(AppPath() & ConfPath, "Schedule", "AutoReScan", "0", False)
                 NumericUpDown2.Enabled = False
                 Label62.Enabled = False
             End If
@@ -186,29 +186,29 @@ Partial Public Class Form14
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
-        If LoadCopleteV = 1 Then
+        If LoadCompleteV = 1 Then
 
             If LinkLabel6.Visible = False Then
                 If CydetraProgLoadComplete = 7 Then
                     SettingAPP(34) = NumericUpDown2.Value.ToString
-                    writeINI(AppPath() & ConfPatch, "OneClick", "MaxReScan", NumericUpDown2.Value.ToString, False)
+                    writeINI(AppPath() & ConfPath, "OneClick", "MaxReScan", NumericUpDown2.Value.ToString, False)
                 End If
             Else
                 If CydetraProgLoadComplete = 7 Then
                     SettingAPP(62) = NumericUpDown2.Value.ToString
-                    writeINI(AppPath() & ConfPatch, "Schedule", "MaxReScan", NumericUpDown2.Value.ToString, False)
+                    writeINI(AppPath() & ConfPath, "Schedule", "MaxReScan", NumericUpDown2.Value.ToString, False)
                 End If
             End If
         End If
     End Sub
 
     Private Sub ListView8_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ListView8.ItemCheck
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         If CydetraProgLoadComplete = 7 Then
             ' ItemCheck fires before the item changes, so e.NewValue holds the new state and
             ' Checked does not. It is written as the CheckState number, 0 or 1. ScanHistoryCheck
             ' must have a slot for every item index.
-            writeINI(AppPath() & ConfPatch, "History", e.Index.ToString, e.NewValue, False)
+            writeINI(AppPath() & ConfPath, "History", e.Index.ToString, e.NewValue, False)
             ScanHistoryCheck(e.Index) = e.NewValue
         End If
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class Form14
     ''' changes are saved here.
     ''' </summary>
     Private Sub TreeView1_AfterCheck1(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterCheck
-        If CydetraProgLoadComplete = 7 AndAlso LoadCopleteV = 1 Then
+        If CydetraProgLoadComplete = 7 AndAlso LoadCompleteV = 1 Then
 
             ' InStr returns a position, so any Name containing "FromDB" takes this branch.
             If InStr(e.Node.Name, "FromDB") Then
@@ -344,7 +344,7 @@ Partial Public Class Form14
                         End If
                     End With
                 Next
-                writeINI(AppPath() & ConfPatch, "DBapp", e.Node.Tag, Convert.ToInt32(e.Node.Checked), False)
+                writeINI(AppPath() & ConfPath, "DBapp", e.Node.Tag, Convert.ToInt32(e.Node.Checked), False)
 
             ElseIf InStr(e.Node.Tag, "|") Then
                 ' Tag is "key|index". The index picks the ScanDiskList entry and the key names the
@@ -354,7 +354,7 @@ Partial Public Class Form14
                 Dim ArrData As String() = Split(e.Node.Tag, "|")
                 ScanDiskList(Val(ArrData(1))) = Replace(ScanDiskList(Val(ArrData(1))), "|0|", "|" & Convert.ToInt32(e.Node.Checked).ToString & "|")
                 ScanDiskList(Val(ArrData(1))) = Replace(ScanDiskList(Val(ArrData(1))), "|1|", "|" & Convert.ToInt32(e.Node.Checked).ToString & "|")
-                writeINI(AppPath() & ConfPatch, "DiskCleaner", ArrData(0), Convert.ToInt32(e.Node.Checked), False)
+                writeINI(AppPath() & ConfPath, "DiskCleaner", ArrData(0), Convert.ToInt32(e.Node.Checked), False)
             End If
         End If
     End Sub
@@ -365,10 +365,10 @@ Partial Public Class Form14
             ' gives "10003". Later items are user types keyed by their text with "=" turned into
             ' ":", which GetUserFileType turns back. A user type "a=b" is stored as key "a:b".
             If e.Index <= 7 Then
-                writeINI(AppPath() & ConfPatch, "DiskCleaner", (e.Index + 10000).ToString, e.NewValue, False)
+                writeINI(AppPath() & ConfPath, "DiskCleaner", (e.Index + 10000).ToString, e.NewValue, False)
                 ScanFileTypeCheck(e.Index) = e.NewValue
             Else
-                writeINI(AppPath() & ConfPatch, "DCUserFileType", Replace(ListView10.Items(e.Index).Text, "=", ":"), e.NewValue, False)
+                writeINI(AppPath() & ConfPath, "DCUserFileType", Replace(ListView10.Items(e.Index).Text, "=", ":"), e.NewValue, False)
             End If
         End If
     End Sub
@@ -485,7 +485,7 @@ Partial Public Class Form14
             ' Items 0 to 7 are built-in and cannot be deleted. The INI key is built from the text
             ' before Remove, because afterwards the index no longer points at that item.
             If ListView10.SelectedItems.Item(0).Index > 7 Then
-                writeINI(AppPath() & ConfPatch, "DCUserFileType", Replace(ListView10.Items(ListView10.SelectedItems.Item(0).Index).Text, "=", ":"), "", True)
+                writeINI(AppPath() & ConfPath, "DCUserFileType", Replace(ListView10.Items(ListView10.SelectedItems.Item(0).Index).Text, "=", ":"), "", True)
                 ListView10.Items(ListView10.SelectedItems.Item(0).Index).Remove()
             End If
         End If
@@ -516,10 +516,10 @@ Partial Public Class Form14
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         On Error Resume Next
 
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
 
         SettingAPP(50) = ComboBox1.SelectedIndex.ToString
-        Call writeINI(AppPath() & ConfPatch, "UI", "ImageH", ComboBox1.SelectedIndex.ToString, False)
+        Call writeINI(AppPath() & ConfPath, "UI", "ImageH", ComboBox1.SelectedIndex.ToString, False)
 
         ' Leaving index 4 saves the three track bars before PrevSelItem moves to the new index.
         ' Swapping these steps would lose that save.
@@ -528,9 +528,9 @@ Partial Public Class Form14
             SettingAPP(76) = TrackBar2.Value
             SettingAPP(77) = TrackBar3.Value
 
-            Call writeINI(AppPath() & ConfPatch, "UI", "HH", TrackBar1.Value.ToString, False)
-            Call writeINI(AppPath() & ConfPatch, "UI", "HS", TrackBar2.Value.ToString, False)
-            Call writeINI(AppPath() & ConfPatch, "UI", "HL", TrackBar3.Value.ToString, False)
+            Call writeINI(AppPath() & ConfPath, "UI", "HH", TrackBar1.Value.ToString, False)
+            Call writeINI(AppPath() & ConfPath, "UI", "HS", TrackBar2.Value.ToString, False)
+            Call writeINI(AppPath() & ConfPath, "UI", "HL", TrackBar3.Value.ToString, False)
         End If
         PrevSelItem = ComboBox1.SelectedIndex
 

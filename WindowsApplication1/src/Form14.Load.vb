@@ -39,7 +39,7 @@ Partial Public Class Form14
     Private Sub LinkLabel45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel45.Click
         ' Set before ShowDialog so Form7 opens on ignore type 1; disposing the default instance
         ' afterwards makes the next open start from a fresh form.
-        CurentIgnoreType = 1
+        CurrentIgnoreType = 1
         Form7.ShowDialog(GroupBox6.Parent)
         Form7.Dispose()
     End Sub
@@ -104,7 +104,7 @@ Partial Public Class Form14
     Public Sub LoadForm()
         Me.Icon = Form1.Icon
         ' Stays 0 while setup runs and becomes 1 only after every step below has finished.
-        LoadCopleteV = 0
+        LoadCompleteV = 0
         Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
         Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
 
@@ -181,7 +181,7 @@ Partial Public Class Form14
         End Select
 #End Region
         GlobalVar.SettingAPP(100) = "1"
-        LoadCopleteV = 1
+        LoadCompleteV = 1
     End Sub
 
 

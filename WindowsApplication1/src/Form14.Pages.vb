@@ -57,9 +57,9 @@ Partial Public Class Form14
     ''' </summary>
     Public Sub GetSetting(ByVal Page As Integer)
         If PageSetIsLoad(Page - 2) = 1 Then Exit Sub
-        Dim WasLoaded As Integer = LoadCopleteV
+        Dim WasLoaded As Integer = LoadCompleteV
         Dim ListFile As String = AppPath() & "Data\Lists.set"
-        LoadCopleteV = 0
+        LoadCompleteV = 0
         Select Case Page
             Case 2
                 ComboBox6.Items.Clear()
@@ -124,7 +124,7 @@ Partial Public Class Form14
                 CheckBox8.Checked = SettingAPP(49) = "1"
         End Select
         PageSetIsLoad(Page - 2) = 1
-        LoadCopleteV = WasLoaded
+        LoadCompleteV = WasLoaded
     End Sub
 
     ''' <summary>
@@ -132,9 +132,9 @@ Partial Public Class Form14
     ''' ([Schedule], the same slots plus 28), told apart by LinkLabel6.Visible.
     ''' </summary>
     Public Sub ShowOneClickMenu(ByVal Mode As Integer)
-        Dim WasLoaded As Integer = LoadCopleteV
+        Dim WasLoaded As Integer = LoadCompleteV
         Dim Slot As Integer = Mode * 28
-        LoadCopleteV = 0
+        LoadCompleteV = 0
         LinkLabel6.Visible = (Mode = 1)
         CheckBox4.Visible = True : ComboBox3.Visible = True
         GroupBox11.Text = If(Mode = 1, LinkLabel5.Text, LinkLabel40.Text)
@@ -146,11 +146,11 @@ Partial Public Class Form14
         NumericUpDown1.Value = Val(SettingAPP(33 + Slot)) : NumericUpDown2.Value = Val(SettingAPP(34 + Slot))
         NumericUpDown1.Enabled = CheckBox32.Checked : Label59.Enabled = CheckBox32.Checked
         NumericUpDown2.Enabled = CheckBox36.Checked : Label62.Enabled = CheckBox36.Checked
-        ComboBox3.SelectedIndex = Val(If(Mode = 1, SettingAPP(63), sGetINI(AppPath() & ConfPatch, "OneClick", "SearchType", "0")))
+        ComboBox3.SelectedIndex = Val(If(Mode = 1, SettingAPP(63), sGetINI(AppPath() & ConfPath, "OneClick", "SearchType", "0")))
         CheckBox4.Checked = SettingAPP(If(Mode = 1, 64, 67)) = "1"
         ComboBox3.Enabled = Mode = 1 Or CheckBox4.Checked
         ShowSettingPage(GroupBox11, If(Mode = 1, "LinkLabel5", "LinkLabel40"))
-        LoadCopleteV = WasLoaded
+        LoadCompleteV = WasLoaded
     End Sub
 #End Region
 
@@ -183,9 +183,9 @@ Partial Public Class Form14
 #Region "Options"
     ''' <summary>Keeps a check box in SettingAPP(Slot) and in Config.set as 1 or 0.</summary>
     Private Sub SaveCheck(ByVal Box As CheckBox, ByVal Slot As Integer, ByVal Section As String, ByVal Key As String)
-        If LoadCopleteV = 0 Then Exit Sub
+        If LoadCompleteV = 0 Then Exit Sub
         SettingAPP(Slot) = If(Box.CheckState = CheckState.Checked, "1", "0")
-        writeINI(AppPath() & ConfPatch, Section, Key, SettingAPP(Slot), False)
+        writeINI(AppPath() & ConfPath, Section, Key, SettingAPP(Slot), False)
     End Sub
 
     Private Sub CheckBox29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox29.CheckedChanged
@@ -215,8 +215,8 @@ Partial Public Class Form14
     End Sub
 
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
-        If LoadCopleteV = 0 Then Exit Sub
-        SettingAPP(0) = ComboBox6.Text : writeINI(AppPath() & ConfPatch, "Language", "Name", ComboBox6.Text, False)
+        If LoadCompleteV = 0 Then Exit Sub
+        SettingAPP(0) = ComboBox6.Text : writeINI(AppPath() & ConfPath, "Language", "Name", ComboBox6.Text, False)
         LoadLanguage()
         SetLanguage()
         Form1.SetLanguage()
@@ -235,7 +235,7 @@ Partial Public Class Form14
     End Sub
 
     Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
-        CurentIgnoreType = 0
+        CurrentIgnoreType = 0
         Form7.ShowDialog(GroupBox5.Parent)
         Form7.Dispose()
     End Sub

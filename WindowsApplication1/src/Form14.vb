@@ -9,7 +9,7 @@ Partial Public Class Form14
     ''' </summary>
     Dim ListLVDefStyle14(10) As Integer
     Dim OneReparentLV As Integer = 0
-    Dim LoadCopleteV As Integer = 0
+    Dim LoadCompleteV As Integer = 0
     Dim PrevSelItem As Integer = 0
     Dim PrevSelItem2 As Integer = 0
     Dim IsSlideCng As Integer = 0

@@ -13,7 +13,7 @@ Module GlobalVar
     Public SettingAPP(100) As String
     Public LanguageBD(460) As String
     Public SelSettingMenu As Integer = 0
-    Public ConfPatch As String = "Data\Config.set"
+    Public ConfPath As String = "Data\Config.set"
     ''' <summary>7 once the program has loaded its settings and language.</summary>
     Public CydetraProgLoadComplete As Integer = 0
     Public ScanDiskList() As String
@@ -27,7 +27,7 @@ Module GlobalVar
     Public OStype As Integer = Val(WTask.GetOSv)
     Public LV_Border_Color As Color = Color.FromArgb(200, 200, 200)
     ''' <summary>Which ignored list Form7 shows: 0 the registry cleaner's, 1 the disk cleaner's.</summary>
-    Public CurentIgnoreType As Integer = 0
+    Public CurrentIgnoreType As Integer = 0
 
     ''' <summary>
     ''' Slot|Section|Key|Default: where each SettingAPP slot is kept in Config.set. The Schedule
@@ -56,7 +56,7 @@ Module GlobalVar
     Public Sub LoadSettings()
         For Each SettingKey As String In SettingKeys
             Dim ArrData As String() = Split(SettingKey, "|")
-            SettingAPP(Val(ArrData(0))) = sGetINI(AppPath() & ConfPatch, ArrData(1), ArrData(2), ArrData(3))
+            SettingAPP(Val(ArrData(0))) = sGetINI(AppPath() & ConfPath, ArrData(1), ArrData(2), ArrData(3))
         Next
         SettingAPP(100) = "0"
         IgnLogFPATH = Val(SettingAPP(55))
@@ -67,17 +67,17 @@ Module GlobalVar
         Dim Items As String() = sGetINIAllKeyInSection(ListFile, "History")
         ReDim ScanHistoryCheck(UBound(Items))
         For I As Integer = 0 To UBound(Items)
-            ScanHistoryCheck(I) = Val(sGetINI(AppPath() & ConfPatch, "History", I.ToString, If(I = 2, "0", "1")))
+            ScanHistoryCheck(I) = Val(sGetINI(AppPath() & ConfPath, "History", I.ToString, If(I = 2, "0", "1")))
         Next
         For I As Integer = 0 To 7
-            ScanFileTypeCheck(I) = Val(sGetINI(AppPath() & ConfPatch, "DiskCleaner", (I + 10000).ToString, "1"))
+            ScanFileTypeCheck(I) = Val(sGetINI(AppPath() & ConfPath, "DiskCleaner", (I + 10000).ToString, "1"))
         Next
         Items = sGetINIAllKeyInSection(ListFile, "DiskList")
         ReDim ScanDiskList(UBound(Items))
         For I As Integer = 0 To UBound(Items)
             ' Key|Checked|Caption|TopNode; the check saved under [DiskCleaner] Key wins.
             Dim ArrData As String() = Split(sGetINI(ListFile, "DiskList", I.ToString, ""), "|")
-            ArrData(1) = sGetINI(AppPath() & ConfPatch, "DiskCleaner", ArrData(0), ArrData(1))
+            ArrData(1) = sGetINI(AppPath() & ConfPath, "DiskCleaner", ArrData(0), ArrData(1))
             ScanDiskList(I) = Join(ArrData, "|")
         Next
         theAPP.Clear()
