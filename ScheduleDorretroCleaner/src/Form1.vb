@@ -266,7 +266,7 @@ Public Class Form1
                     Case 1
                         ' DayOfWeek counts Sunday as 0. Mapping it to 7 lines it up with
                         ' WeekdayName counted from Monday, where 1 is Monday and 7 is Sunday.
-                        Dim DayNum As Integer = Val(Now.DayOfWeek)
+                        Dim DayNum As Integer = Now.DayOfWeek
                         If DayNum = 0 Then DayNum = 7
                         If Time.ToLower = Jtime.Text.ToLower Then
                             ' Both sides are compared in lower case because UFirst capitalised the

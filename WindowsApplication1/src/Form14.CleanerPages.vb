@@ -464,7 +464,7 @@ Partial Public Class Form14
         ' Errors are skipped one statement at a time instead of stopping the load.
         On Error Resume Next
         Dim iCnt As Integer
-        Dim tmpusfType() As String = sGetINIAllKeyInSection(AppPath() & "Data\Config.set", "DCUserFileType")
+        Dim tmpusfType() As String = sGetINIAllKeyInSection(AppPath() & ConfPath, "DCUserFileType")
         For iCnt = 0 To UBound(tmpusfType)
             tmpusfType(iCnt) = Trim(tmpusfType(iCnt))
 
@@ -475,7 +475,7 @@ Partial Public Class Form14
                 ' A missing value reads as "0", so the item stays unchecked. Setting Checked
                 ' raises ListView10_ItemCheck, which writes the value back when
                 ' CydetraProgLoadComplete is 7.
-                If sGetINI(AppPath() & "Data\Config.set", "DCUserFileType", tmpusfType(iCnt), "0") = "1" Then Me.ListView10.Items(Me.ListView10.Items.Count - 1).Checked = True
+                If sGetINI(AppPath() & ConfPath, "DCUserFileType", tmpusfType(iCnt), "0") = "1" Then Me.ListView10.Items(Me.ListView10.Items.Count - 1).Checked = True
 
             End If
         Next
