@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Main = WindowsApplication1
 
 ''' <summary>
-''' The main program (part 002): Form1 as it starts, and Form14 as Form1's Settings entries open
+''' The main program: Form1 as it starts, and Form14 as Form1's Settings entries open
 ''' it (modal), each check running while the dialog is up.
 ''' </summary>
 Public Class MainTests
@@ -70,7 +70,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M1_StartLoadsSettingsAndLanguageAndOpensSettingsOnEitherPage()
+    Public Sub StartLoadsSettingsAndLanguageAndOpensSettingsOnEitherPage()
         File.WriteAllText(Path.Combine(Here, "Data", "Language", "Test2.lng"), "[Main]" & vbLf & "230=Einstellungen" & vbLf & "100=Allgemein" & vbLf & "[Schedule]" & vbLf & "0=Haeufigkeit:" & vbLf)
         Start("[Language]" & vbLf & "Name=Test2" & vbLf & "[UI]" & vbLf & "IX=5" & vbLf)
         Assert.Equal(7, Main.GlobalVar.CydetraProgLoadComplete)
@@ -91,7 +91,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M2_EachMenuLinkShowsItsPageWithItsSavedValues()
+    Public Sub EachMenuLinkShowsItsPageWithItsSavedValues()
         Start("[Manual]" & vbLf & "CreateBackup1=0" & vbLf & "[UI]" & vbLf & "IX=7" & vbLf & "[Schedule]" & vbLf & "JDC=0" & vbLf)
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -114,7 +114,7 @@ Public Class MainTests
             End Sub)
     End Sub
     <Fact>
-    Public Sub M3_GeneralSavesTheLanguageAndReappliesCaptions()
+    Public Sub GeneralSavesTheLanguageAndReappliesCaptions()
         File.WriteAllText(Path.Combine(Here, "Data", "Language", "Test3.lng"), "[Main]" & vbLf & "230=Reglages" & vbLf)
         Start("[General]" & vbLf & "AutoUpdate=0" & vbLf)
         Settings(Window.SettingsToolStripMenuItem,
@@ -137,7 +137,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M4_RegistryCleanerOptionsSelectionAndIgnoredList()
+    Public Sub RegistryCleanerOptionsSelectionAndIgnoredList()
         Start("")
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -169,7 +169,7 @@ Public Class MainTests
 
     ''' <summary>Also the rules: the top nodes save nothing, built-in types 0 to 7 cannot be deleted, an empty type adds nothing.</summary>
     <Fact>
-    Public Sub M5_DiskCleanerTreeFileTypesAndIgnoredList()
+    Public Sub DiskCleanerTreeFileTypesAndIgnoredList()
         Start("[DiskCleaner]" & vbLf & "Prefetch=1" & vbLf & "10003=0" & vbLf & "[DCUserFileType]" & vbLf & "*.a:b=1" & vbLf)
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -235,7 +235,7 @@ Public Class MainTests
 
     ''' <summary>Also the rule that ItemCheck saves the new state, not the one before.</summary>
     <Fact>
-    Public Sub M6_HistoryCleanerChecksAndBackup()
+    Public Sub HistoryCleanerChecksAndBackup()
         Start("[History]" & vbLf & "1=0" & vbLf)
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -257,7 +257,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M7_ManualStartupAndUninstallBackups()
+    Public Sub ManualStartupAndUninstallBackups()
         Start("")
         Settings(Window.SettingsToolStripMenuItem,
             Sub(Form14)
@@ -277,7 +277,7 @@ Public Class MainTests
     ''' slots 28 further on; AutoDel and AutoReScan enable their boxes.
     ''' </summary>
     <Fact>
-    Public Sub M8_OneClickAndScheduleKeepTheirOwnOptions()
+    Public Sub OneClickAndScheduleKeepTheirOwnOptions()
         Start("")
         Settings(Window.OneClickToolStripMenuItem,
             Sub(Form14)
@@ -306,7 +306,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M8_SetScheduleStartsScheduleFromTheInstallFolder()
+    Public Sub SetScheduleStartsScheduleFromTheInstallFolder()
         Start("")
         Dim Windows As Func(Of String()) = Function() ScheduleTests.Xdotool("search --name ""JCleaner: Schedule""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         ' The ids of the processes that run Schedule.exe, read from their command lines.
@@ -329,7 +329,7 @@ Public Class MainTests
 
     ''' <summary>Also the rule that CheckBox7 hides the user name only behind the licence gate.</summary>
     <Fact>
-    Public Sub M9_EachUIChoiceShowsOnTheMainWindowAtOnce()
+    Public Sub EachUIChoiceShowsOnTheMainWindowAtOnce()
         Start("")
         Dim Top As Integer = Window.TabControl1.Top
         Settings(Window.SettingsToolStripMenuItem,
@@ -363,7 +363,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub M10_ActivationCenterLinkIsNeverShown()
+    Public Sub ActivationCenterLinkIsNeverShown()
         Start("")
         Settings(Window.SettingsToolStripMenuItem, Sub(Form14) Assert.False(Form14.LinkLabel4.Visible))
     End Sub

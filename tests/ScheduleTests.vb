@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Schedule = Schedule_Dorretro_Cleaner
 
-''' <summary>Schedule.exe (part 001): its window as the program opens it, and the rules under it.</summary>
+''' <summary>Schedule.exe: its window as the program opens it, and the rules under it.</summary>
 Public Class ScheduleTests
     Implements IDisposable
 
@@ -79,7 +79,7 @@ Public Class ScheduleTests
     End Function
 
     <Fact>
-    Public Sub S1_StartShowsSavedChoicesAndLanguageCaptions()
+    Public Sub StartShowsSavedChoicesAndLanguageCaptions()
         File.WriteAllText(Path.Combine(Here, "Data", "Language", "Test.lng"),
             "[Schedule]" & vbLf & String.Join(vbLf, Enumerable.Range(0, 15).Select(Function(I) I & "=T" & I)))
         Open("[Language]" & vbLf & "Name=Test" & vbLf & "[Schedule]" & vbLf & "Freq=1" & vbLf & "Day=2" & vbLf & "Time=9:05" & vbLf & "TrayIcon=0" & vbLf)
@@ -92,7 +92,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S1_MissingLanguageFileAndOutOfRangeValuesFallBack()
+    Public Sub MissingLanguageFileAndOutOfRangeValuesFallBack()
         Open("[Language]" & vbLf & "Name=Nowhere" & vbLf & "[Schedule]" & vbLf & "Freq=7" & vbLf & "Day=9" & vbLf & "MDay=40" & vbLf)
         Assert.Equal("Frequency:", Window.Label1.Text)
         Assert.Equal("Daily", Window.ComboBox1.Text)
@@ -104,7 +104,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S2_FrequencyRefillsTheDaysAndIsSaved()
+    Public Sub FrequencyRefillsTheDaysAndIsSaved()
         Open("")
         Window.ComboBox1.SelectedIndex = 2
         Assert.Equal(32, Window.ComboBox2.Items.Count)
@@ -120,7 +120,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S3_DayAndTimeAreSavedAndShownAfterARestart()
+    Public Sub DayAndTimeAreSavedAndShownAfterARestart()
         Open("")
         Window.ComboBox1.SelectedIndex = 1
         Window.ComboBox2.SelectedIndex = 1
@@ -138,7 +138,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S4_TrayOptionIsSavedAndShowsOrHidesTheIcon()
+    Public Sub TrayOptionIsSavedAndShowsOrHidesTheIcon()
         Open("")
         Assert.True(Window.NotifyIcon1.Visible)
         Window.CheckBox1.Checked = False
@@ -150,7 +150,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S5_EnableRegistersTheLogonStartAndDisableRemovesIt()
+    Public Sub EnableRegistersTheLogonStartAndDisableRemovesIt()
         Open("")
         Window.Button1.PerformClick()
         Assert.True(Window.Timer1.Enabled)
@@ -176,8 +176,8 @@ Public Class ScheduleTests
 
     ''' <summary>Ticks of Timer1 in the first seconds of the minute that Jtime holds.</summary>
     <Fact>
-    Public Sub S6_TimedStartMatchesTheDayAndStartsOncePerMinute()
-        Dim Folder As String = Install("S6", "")
+    Public Sub TimedStartMatchesTheDayAndStartsOncePerMinute()
+        Dim Folder As String = Install("TimedStart", "")
         Open("")
         Dim Tick As MethodInfo = GetType(Schedule.Form1).GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim Starts As Func(Of Integer) = Function() If(File.Exists(Path.Combine(Folder, "started.txt")), File.ReadAllLines(Path.Combine(Folder, "started.txt")).Length, 0)
@@ -208,8 +208,8 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S7_MStartRunsHiddenAndStartsTheMainProgramAtTheSetMinute()
-        Dim Folder As String = Install("S7", "[Schedule]" & vbLf & "Freq=0" & vbLf & "Time=" & Format(Now.AddMinutes(1), "H:mm") & vbLf)
+    Public Sub MStartRunsHiddenAndStartsTheMainProgramAtTheSetMinute()
+        Dim Folder As String = Install("HiddenStart", "[Schedule]" & vbLf & "Freq=0" & vbLf & "Time=" & Format(Now.AddMinutes(1), "H:mm") & vbLf)
         ' Mono names no process on its windows: the new windows that carry the title are the child's.
         Dim Windows As Func(Of String, String()) = Function(Options) Xdotool("search " & Options & " --name ""JCleaner: Schedule""").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Dim Before As String() = Windows("")
@@ -223,7 +223,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub S8_WindowHidesWhileTheScheduleRunsAndTheTrayShowsIt()
+    Public Sub WindowHidesWhileTheScheduleRunsAndTheTrayShowsIt()
         Open("")
         Window.Button1.PerformClick()
         Window.Close()
@@ -237,7 +237,7 @@ Public Class ScheduleTests
 
     ''' <summary>Minimized through a window manager, the window hides only when the tray icon can bring it back.</summary>
     <Fact>
-    Public Sub S8_MinimizingHidesOnlyWithTheTrayIcon()
+    Public Sub MinimizingHidesOnlyWithTheTrayIcon()
         Dim Manager As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
         Try
             Threading.Thread.Sleep(1500)
@@ -260,8 +260,8 @@ Public Class ScheduleTests
 
     ''' <summary>The tray menu's Stop and Close, chosen in a tray area with the mouse and keys.</summary>
     <Fact>
-    Public Sub S8_StopAndCloseRemovesTheAutostartAndEnds()
-        Dim Folder As String = Install("S8", "")
+    Public Sub StopAndCloseRemovesTheAutostartAndEnds()
+        Dim Folder As String = Install("StopAndClose", "")
         Directory.CreateDirectory(Path.Combine(Folder, "Tasks"))
         File.WriteAllText(Path.Combine(Folder, "Tasks", "JCleaner - Schedule.task"), "Name=JCleaner - Schedule")
         Dim Tray As Process = Process.Start(New ProcessStartInfo("trayer", "--edge top --align left --widthtype pixel --width 200 --heighttype pixel --height 30") With {.UseShellExecute = False})
